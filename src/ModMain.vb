@@ -1,0 +1,5 @@
+Module ModMain
+    Sub Main()
+        CreateAccObject()
+    End Sub
+End Module

@@ -1,0 +1,2 @@
+Public Class classConnection
+End Class
